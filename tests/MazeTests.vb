@@ -1,5 +1,3 @@
-Imports WindowsApplication1
-
 ' One class, so xunit runs the tests one at a time: they share the one pointer.
 Public Class MazeTests
     Private Shared Function Find(form As Form, name As String) As Control
