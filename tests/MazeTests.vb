@@ -40,6 +40,11 @@ Public Class MazeTests
         Return condition()
     End Function
 
+    ' The title shows the misses, and a miss sends the pointer back to the start.
+    Private Shared Function MissCounted(form As Form, misses As String) As Boolean
+        Return Until(Function() form.Text = misses AndAlso Cursor.Position = StartSpot(form), 5)
+    End Function
+
     Private Shared Function ShownMaze() As Form1
         Dim form As New Form1
         form.Show()
@@ -59,9 +64,9 @@ Public Class MazeTests
     Public Sub WallCountsAMissAndSendsThePointerToTheStart()
         Using form = ShownMaze()
             Cursor.Position = Center(Find(form, "Panel3"))
-            Assert.True(Until(Function() form.Text = "1" AndAlso Cursor.Position = StartSpot(form), 5))
+            Assert.True(MissCounted(form, "1"))
             Cursor.Position = Center(Find(form, "Panel19"))
-            Assert.True(Until(Function() form.Text = "2" AndAlso Cursor.Position = StartSpot(form), 5))
+            Assert.True(MissCounted(form, "2"))
         End Using
     End Sub
 
@@ -77,7 +82,7 @@ Public Class MazeTests
                               End Function, 20))
             ' Panel29 now moves down: rest the pointer just below it.
             Cursor.Position = panel29.Parent.PointToScreen(New Point(panel29.Left + panel29.Width \ 2, panel29.Bottom + 5))
-            Assert.True(Until(Function() form.Text = "1" AndAlso Cursor.Position = StartSpot(form), 5))
+            Assert.True(MissCounted(form, "1"))
         End Using
     End Sub
 
