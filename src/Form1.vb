@@ -72,14 +72,14 @@ Public Class Form1
     End Sub
 
     Private Sub Panel31_Click(sender As Object, e As EventArgs) Handles Panel31.Click
-        Dim startPoint = Panel30.Location
-        startPoint.Offset(20, 20)
-        Cursor.Position = PointToScreen(startPoint)
+        Dim padPoint = Panel30.Location
+        padPoint.Offset(20, 20)
+        Cursor.Position = PointToScreen(padPoint)
     End Sub
 
     Private Sub Panel32_Click(sender As Object, e As EventArgs) Handles Panel32.Click
-        Dim startPoint = Panel33.Location
-        startPoint.Offset(20, 20)
-        Cursor.Position = PointToScreen(startPoint)
+        Dim padPoint = Panel33.Location
+        padPoint.Offset(20, 20)
+        Cursor.Position = PointToScreen(padPoint)
     End Sub
 End Class
